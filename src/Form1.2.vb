@@ -176,7 +176,7 @@ Partial Public Class Form1
     ''' Only KJV and the Default item are checked at start. Button1_Click has no KJV branch, so with
     ''' just these checked its fallback search stands.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label16.Text = "Welcome To Prophecy Expert v3.0: Your personal research assistant."
         KJVToolStripMenuItem.Checked = True
         DefaultToolStripMenuItem2.Checked = True

@@ -578,8 +578,8 @@ Partial Public Class Form1
             WebBrowser3.Navigate("http://www.biblegateway.com/audio/dramatized/kjv/Ecc.1-Ecc.12")
         End If
 
-        ' The list item must read "Song on Solomon" exactly for this branch to fire.
-        If ListBox11.Text = "Song on Solomon" Then
+        ' The list item must read "Song of Solomon" exactly for this branch to fire.
+        If ListBox11.Text = "Song of Solomon" Then
 
             WebBrowser3.Navigate("http://www.biblegateway.com/audio/dramatized/kjv/Song.1-Song.8")
         End If

@@ -107,7 +107,7 @@ Partial Public Class Form1
         End If
         ' If no string matches, for example when nothing is selected and Text is empty, the
         ' browser stays on its current page.
-        If ListBox12.Text = "Song on Solomon" Then
+        If ListBox12.Text = "Song of Solomon" Then
             WebBrowser3.Navigate("http://www.biblegateway.com/audio/dramatized/niv/Song.1-Song.8")
         End If
         If ListBox12.Text = "Isaiah" Then

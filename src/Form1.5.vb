@@ -81,9 +81,9 @@ Partial Public Class Form1
 		If ListBox13.Text = "Ecclesiastes" Then
 			WebBrowser3.Navigate("http://www.biblegateway.com/audio/mcconachie/nasb/Ecc.1-Ecc.12")
 		End If
-		' This branch runs only for the exact text "Song on Solomon", so the list item must read
+		' This branch runs only for the exact text "Song of Solomon", so the list item must read
 		' the same.
-		If ListBox13.Text = "Song on Solomon" Then
+		If ListBox13.Text = "Song of Solomon" Then
 			WebBrowser3.Navigate("http://www.biblegateway.com/audio/mcconachie/nasb/Song.1-Song.8")
 		End If
 		If ListBox13.Text = "Isaiah" Then
