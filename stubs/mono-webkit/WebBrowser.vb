@@ -110,10 +110,12 @@ Namespace Mono.WebKit
 
         Public Property Offline As Boolean
 
-        ' Like a browser's address bar, an address typed without a scheme is taken as http.
+        ' Like a browser's address bar, an address typed without a scheme is taken as http; one
+        ' that is no address even so isn't loaded.
         Public Sub Go(ByVal url As String) Implements INavigation.Go
             Dim address As Uri = Nothing
             If Not Uri.TryCreate(url, UriKind.Absolute, address) Then url = "http://" & url
+            If Not Uri.TryCreate(url, UriKind.Absolute, address) Then Return
             history.RemoveRange(current + 1, history.Count - current - 1)
             history.Add(url)
             current = history.Count - 1
