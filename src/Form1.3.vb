@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' before the page has loaded, so code after a Navigate call must not expect the new page
     ''' to be there yet.
     ''' </summary>
-    Private Sub BBCWorldNewsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BBCWorldNewsToolStripMenuItem.Click
+    Private Sub BBCWorldNewsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BBCWorldNewsToolStripMenuItem.Click, WorldNewsToolStripMenuItem1.Click
         WebBrowser3.Navigate("http://www.bbc.co.uk/news/world/")
     End Sub
 
@@ -30,7 +30,7 @@ Partial Public Class Form1
         WebBrowser3.Navigate("http://www.blogtalkradio.com/radiohost")
     End Sub
 
-    Private Sub RegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterToolStripMenuItem.Click
+    Private Sub RegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterToolStripMenuItem.Click, SignUpToolStripMenuItem.Click
         ' The query string goes to the forum exactly as written, spelling included. Editing it
         ' changes which forum action the link runs.
         WebBrowser3.Navigate("http://www.ministry.example/prophecyforums/index.php?action=refferals;refferedby=1")
@@ -390,7 +390,7 @@ Partial Public Class Form1
     ''' The message appears at once. The home page arrives later, because Navigate does not wait
     ''' for the load.
     ''' </summary>
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click, HomePageToolStripMenuItem.Click
         Label16.Text = "I am now returning you to the Prophecy Expert home page."
         WebBrowser3.Navigate("http://www.homepage.example")
 

@@ -10,6 +10,17 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Notes() As String
+            Get
+                Return CType(Me("Notes"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Notes") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
