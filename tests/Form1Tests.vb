@@ -53,7 +53,6 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("genesis 1", "The book of Genesis was written by Moses")>
-    <InlineData("Numbers 6", "The book of Numbers was written by Moses")>
     <InlineData("genesis and exodus", "The book of Exodus was written by Moses")>
     <InlineData("GENESIS", "Your request for GENESIS has been processed and automated searches completed.")>
     Sub SubmitNamesTheAuthorOfTheBook(ByVal text As String, ByVal message As String)

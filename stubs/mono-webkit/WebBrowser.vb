@@ -43,7 +43,8 @@ Namespace Mono.WebKit
             Return fromType Is GetType(IWebBrowser) OrElse fromType.IsInstanceOfType(engine)
         End Function
 
-        ' CreateNewWindow has no counterpart in Engine: adding or removing its handler does nothing.
+        ' A member that Engine lacks, such as CreateNewWindow, Document or Render, does nothing and
+        ' answers Nothing.
         Public Overrides Function Invoke(ByVal msg As IMessage) As IMessage
             If TypeOf msg Is IConstructionCallMessage Then Return EnterpriseServicesHelper.CreateConstructionReturnMessage(msg, GetTransparentProxy())
             Dim c As IMethodCallMessage = msg
@@ -52,33 +53,16 @@ Namespace Mono.WebKit
         End Function
     End Class
 
-    ' IWebBrowser's members, CreateNewWindow aside, and the navigation with its history.
+    ' The IWebBrowser members that answer something or raise the load events, and the navigation
+    ' with its history.
     Public Class Engine
         Implements INavigation
 
         Private ReadOnly history As New List(Of String)
         Private current As Integer = -1
 
-        Public Event Alert As AlertEventHandler
-        Public Event ContextMenuShown As ContextMenuEventHandler
-        Public Event Focus As EventHandler
-        Public Event KeyDown As NodeEventHandler
-        Public Event KeyPress As NodeEventHandler
-        Public Event KeyUp As NodeEventHandler
         Public Event LoadCommited As LoadCommitedEventHandler
-        Public Event LoadFinished As LoadFinishedEventHandler
         Public Event LoadStarted As LoadStartedEventHandler
-        Public Event MouseClick As NodeEventHandler
-        Public Event MouseDoubleClick As NodeEventHandler
-        Public Event MouseDown As NodeEventHandler
-        Public Event MouseEnter As NodeEventHandler
-        Public Event MouseLeave As NodeEventHandler
-        Public Event MouseMove As NodeEventHandler
-        Public Event MouseUp As NodeEventHandler
-        Public Event NavigationRequested As NavigationRequestedEventHandler
-        Public Event ProgressChanged As ProgressChangedEventHandler
-        Public Event SecurityChanged As SecurityChangedEventHandler
-        Public Event StatusChanged As StatusChangedEventHandler
 
         Public Function Load(ByVal handle As IntPtr, ByVal width As Integer, ByVal height As Integer) As Boolean
             Return True
@@ -93,18 +77,6 @@ Namespace Mono.WebKit
         Public ReadOnly Property Navigation As INavigation
             Get
                 Return Me
-            End Get
-        End Property
-
-        Public ReadOnly Property Document As IDocument
-            Get
-                Return Nothing
-            End Get
-        End Property
-
-        Public ReadOnly Property Window As IWindow
-            Get
-                Return Nothing
             End Get
         End Property
 
@@ -183,36 +155,6 @@ Namespace Mono.WebKit
         End Sub
 
         Public Sub [Stop]() Implements INavigation.Stop
-        End Sub
-
-        Public Sub Activate()
-        End Sub
-
-        Public Sub Deactivate()
-        End Sub
-
-        Public Sub ExecuteScript(ByVal script As String)
-        End Sub
-
-        Public Sub FocusIn(ByVal focus As FocusOption)
-        End Sub
-
-        Public Sub FocusOut()
-        End Sub
-
-        Public Sub Render(ByVal data As Byte())
-        End Sub
-
-        Public Sub Render(ByVal html As String)
-        End Sub
-
-        Public Sub Render(ByVal html As String, ByVal uri As String, ByVal contentType As String)
-        End Sub
-
-        Public Sub Resize(ByVal width As Integer, ByVal height As Integer)
-        End Sub
-
-        Public Sub Shutdown()
         End Sub
     End Class
 End Namespace
