@@ -39,7 +39,7 @@ Public Class Form1Tests
     <InlineData("", "www.example.com", "http://www.example.com")>
     <InlineData("", "John 3:16", "http://bibleresources.bible.com/passagesearchresults.php?passage1=John 3:16&version1=9")>
     <InlineData("", "see example.org 1:1", "http://bibleresources.bible.com/passagesearchresults.php?passage1=see example.org 1:1&version1=9")>
-    <InlineData("NASB", "www.example.com", Keyword & "&multiplemethod=all&numpageresults=25&select=searchBible&keyword=www.example.com&Submit.x=0&Submit.y=0&version=49")>
+    <InlineData("NASB", "www.example.com", "http://bibleresources.bible.com/keywordsearchresults.php?multiplemethod=all&numpageresults=25&select=searchBible&keyword=www.example.com&Submit.x=0&Submit.y=0&version=49")>
     <InlineData("Young's", "faith", Keyword & "faith&multiplemethod=all&version1=15&numpageresults=25&sortorder=bookorder")>
     <InlineData("Young's", "Ruth 1:16", "http://bibleresources.bible.com/passagesearchresults.php?passage1=Ruth 1:16&version1=15")>
     Sub SubmitPicksThePageByTextAndVersion(ByVal version As String, ByVal text As String, ByVal page As String)
@@ -47,7 +47,7 @@ Public Class Form1Tests
                    If version = "NASB" Then f.Button12.PerformClick()
                    If version = "Young's" Then f.YoungsLiteralTranslationToolStripMenuItem.PerformClick()
                    UI.Submit(f, text)
-                   UI.AssertPage(page.Replace(Keyword & "&", "http://bibleresources.bible.com/keywordsearchresults.php?"), f)
+                   UI.AssertPage(page, f)
                End Sub)
     End Sub
 
@@ -234,8 +234,8 @@ Public Class Form1Tests
     <Fact>
     Sub LayoutsResizeTheBrowserAndPanels()
         UI.Run(Sub(f)
-                   For Each expert In {CType(f.ExpertToolStripMenuItem, Object), f.Button18}
-                       If TypeOf expert Is Button Then CType(expert, Button).PerformClick() Else CType(expert, ToolStripMenuItem).PerformClick()
+                   For Each expert As Action In {Sub() f.ExpertToolStripMenuItem.PerformClick(), Sub() f.Button18.PerformClick()}
+                       expert()
                        Assert.Equal("Your layout is now set to Expert.", f.Label16.Text)
                        Assert.Equal(280, f.WebBrowser3.Height)
                        Assert.True(f.TextBox3.Visible AndAlso f.TabControl1.Visible AndAlso Not f.TextBox4.Visible)
