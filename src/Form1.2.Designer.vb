@@ -1437,7 +1437,7 @@ Partial Class Form1
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.Filter = "Text Files (.txt)|.txt|MS Word (.doc)|.doc"
+        Me.SaveFileDialog1.Filter = "Text Files (.txt)|*.txt|MS Word (.doc)|*.doc"
         '
         'OpenFileDialog1
         '
@@ -1445,7 +1445,7 @@ Partial Class Form1
         '
         'SaveFileDialog2
         '
-        Me.SaveFileDialog2.Filter = "Text Files (.txt)|.txt|MS Word (.doc)|.doc"
+        Me.SaveFileDialog2.Filter = "Text Files (.txt)|*.txt|MS Word (.doc)|*.doc"
         '
         'OpenFileDialog2
         '

@@ -95,7 +95,7 @@ Partial Public Class Form1
     Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
         ' This hands the download to the browser control. Nothing in this handler runs the
         ' file.
-        WebBrowser3.Navigate("http://www.downloads.example/prophecyexpert/setup.exe")
+        WebBrowser3.Navigate("https://www.downloads.example/prophecyexpert/setup.exe")
     End Sub
 
     ''' <summary>

@@ -270,7 +270,7 @@ Public Class Form1Tests
                        {f.ConnieHuftToolStripMenuItem, "http://speaker-three.example/"},
                        {f.Video1ToolStripMenuItem, "http://www.youtube.com/watch?v=MwOO5OYcGSM"},
                        {f.Video2ToolStripMenuItem, "http://www.youtube.com/watch?v=qy24bydkNXo"},
-                       {f.UpdateToolStripMenuItem, "http://www.downloads.example/prophecyexpert/setup.exe"}}
+                       {f.UpdateToolStripMenuItem, "https://www.downloads.example/prophecyexpert/setup.exe"}}
                    For Each link In links
                        link.Key.PerformClick()
                        UI.AssertPage(link.Value, f)
