@@ -1,10 +1,3 @@
-Imports System.Security.Permissions
-Imports System
-Imports System.Windows.Forms
-Imports System.Drawing.Printing
-Imports System.Data.Odbc
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

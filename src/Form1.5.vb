@@ -1,7 +1,3 @@
-Imports System.Xml.Serialization
-Imports System.Drawing.Drawing2D
-
-
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports System.Net.WebRequestMethods
-
 Public Class Form2
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
