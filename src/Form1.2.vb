@@ -292,8 +292,8 @@ Partial Public Class Form1
         ListBox6.Items.Add("Wizard")
         ListBox6.Items.Add("Wrath of God")
 
-        ' Place names are lowercase like the ListBox1 entries. No selection handler for ListBox9
-        ' appears in this class.
+        ' Place names are lowercase like the ListBox1 entries, as they become bibleatlas.org page
+        ' names in ListBox9_SelectedIndexChanged.
         ListBox9.Items.Add("bethel")
         ListBox9.Items.Add("canaan")
         ListBox9.Items.Add("corinth")
