@@ -66,10 +66,7 @@ Partial Public Class Form1
     ''' current culture. The text goes to the console, not to any control on the form.
     ''' </summary>
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim today As Date = Date.Now
-        Dim dateString As String
-        dateString = "MMM ddd d HH:mm yyyy"
-        Console.WriteLine(today.ToString(dateString))
+        Console.WriteLine(Date.Now.ToString("MMM ddd d HH:mm yyyy"))
     End Sub
 
     Private Sub Video1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Video1ToolStripMenuItem.Click
